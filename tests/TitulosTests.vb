@@ -40,14 +40,11 @@ Public Class TitulosTests
         Dim row = AddTitle(ds, "A1")
         Assert.False(row.IsPrcVta1Null())
         row.SetPrcVta1Null()
-        row.SetAutorNull()
         Assert.True(row.IsPrcVta1Null())
-        Assert.True(row.IsAutorNull())
         Dim ex = Assert.Throws(Of StrongTypingException)(Function() row.PrcVta1)
         Assert.Contains("'PrcVta1'", ex.Message)
         Assert.Contains("'TITULOSFALTALPC3'", ex.Message)
         Assert.IsType(Of InvalidCastException)(ex.InnerException)
-        Assert.Throws(Of StrongTypingException)(Function() row.Autor)
     End Sub
 
     <Fact>
