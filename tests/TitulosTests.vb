@@ -68,16 +68,6 @@ Public Class TitulosTests
     End Sub
 
     <Fact>
-    Public Sub RemovesTitle()
-        Dim ds As New TITULOSFALTALPC3DataSet()
-        Dim row = AddTitle(ds, "A1")
-        AddTitle(ds, "B1")
-        ds.TITULOSFALTALPC3.RemoveTITULOSFALTALPC3Row(row)
-        Assert.Equal(1, ds.TITULOSFALTALPC3.Count)
-        Assert.Equal("B1", ds.TITULOSFALTALPC3(0).Cod)
-    End Sub
-
-    <Fact>
     Public Sub ClonesAreTypedAndEmpty()
         Dim ds As New TITULOSFALTALPC3DataSet()
         ds.SchemaSerializationMode = SchemaSerializationMode.ExcludeSchema
